@@ -61,8 +61,7 @@ Module Module1
             ' entries of the chosen system.
             tilescalculator.spessorefuga.Items.Clear()
             ' Metric values are written with a comma as decimal separator ("0,00", "2,5") while
-            ' the imperial ones use a point, so anything reading these fields back meets a
-            ' different separator in each system.
+            ' the imperial ones use a point, so the calculation reads either as the separator.
             VB6.SetItemString(tilescalculator.spessorefuga, 0, "0")
             VB6.SetItemString(tilescalculator.spessorefuga, 1, "1")
             VB6.SetItemString(tilescalculator.spessorefuga, 2, "2")

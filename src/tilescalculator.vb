@@ -14,7 +14,7 @@ Friend Class tilescalculator
 		label1.text = testi(10)
 		' A zero length or width stops the calculation. Both fields go back to the default text
 		' for the current unit system.
-		If Val(lunghezzaarea.Text) = 0 Or Val(larghezzaarea.Text) = 0 Then
+		If Val(Replace(lunghezzaarea.Text, ",", ".")) = 0 Or Val(Replace(larghezzaarea.Text, ",", ".")) = 0 Then
 			Beep()
 			Y = MsgBox(testi(20), MsgBoxStyle.Critical, "Tiles Calculator")
 			If sistema = 0 Then
@@ -42,13 +42,13 @@ Friend Class tilescalculator
 			If sistema = 0 Then
 				' Surface sizes are in metres here. Multiplying by 1000 keeps all the lengths in
 				' mm.
-				d = CDbl(lunghezzaarea.Text) * 1000
-				p = CDbl(larghezzaarea.Text) * 1000
+				d = Val(Replace(lunghezzaarea.Text, ",", ".")) * 1000
+				p = Val(Replace(larghezzaarea.Text, ",", ".")) * 1000
 				a = d * p
 				' Tile sizes are in cm and the joint in mm, so the tile is scaled ×10 before the
 				' joint is added. da and dp are each tile side plus one joint, in mm.
-				da = CDbl(lunghezzatiles.Text) * 10 + CDbl(spessorefuga.Text)
-				dp = CDbl(larghezzatiles.Text) * 10 + CDbl(spessorefuga.Text)
+				da = Val(Replace(lunghezzatiles.Text, ",", ".")) * 10 + Val(Replace(spessorefuga.Text, ",", "."))
+				dp = Val(Replace(larghezzatiles.Text, ",", ".")) * 10 + Val(Replace(spessorefuga.Text, ",", "."))
 				g = da * dp
 				' Rounds up to the next whole tile, and only exact quotients stay as they are. For
 				' example, 3 m × 2 m with 30×30 cm tiles and a 2 mm joint gives a = 6,000,000 mm²
@@ -71,15 +71,14 @@ Friend Class tilescalculator
 				End If
 				bordertilesnumbermq.Text = VB6.Format(CDbl(bordertilesnumber.Text) * g / 10 ^ 6, "######.##")
 				' For a non-square tile a second figure is appended after "/". It counts the
-				' border laid along the tile's other side, and this figure is not multiplied by
-				' rid.
+				' border laid along the tile's other side, with the same rid.
 				If da <> dp Then '<> rettangolare
-					If Int(ris / dp) = ris / dp Then
-						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp)
-						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format(Int(ris / dp) * g / 10 ^ 6, "######.##")
+					If Int(ris / dp * rid) = ris / dp * rid Then
+						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp * rid)
+						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format(Int(ris / dp * rid) * g / 10 ^ 6, "######.##")
 					Else
-						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp) + 1
-						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format((Int(ris / dp) + 1) * g / 10 ^ 6, "######.##")
+						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp * rid) + 1
+						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format((Int(ris / dp * rid) + 1) * g / 10 ^ 6, "######.##")
 					End If
 				Else 'rettangolare
 					
@@ -106,30 +105,30 @@ Friend Class tilescalculator
 				a = d * p
 				' In imperial mode the tile sizes and the joint are all taken as inches and
 				' converted to mm, so g is in mm² as in the metric branch.
-				da = CDbl(lunghezzatiles.Text) * 25.4 + CDbl(spessorefuga.Text) * 25.4
-				dp = CDbl(larghezzatiles.Text) * 25.4 + CDbl(spessorefuga.Text) * 25.4
+				da = Val(Replace(lunghezzatiles.Text, ",", ".")) * 25.4 + Val(Replace(spessorefuga.Text, ",", ".")) * 25.4
+				dp = Val(Replace(larghezzatiles.Text, ",", ".")) * 25.4 + Val(Replace(spessorefuga.Text, ",", ".")) * 25.4
 				g = da * dp
 				If Int(a / g * rid) = a / g * rid Then
 					surfacetilesnumber.Text = Int(a / g * rid)
 				Else
 					surfacetilesnumber.Text = Int(a / g * rid) + 1
 				End If
-				surfacetilesmq.Text = VB6.Format(CDbl(surfacetilesnumber.Text) * g / 9290300, "######.##")
+				surfacetilesmq.Text = VB6.Format(CDbl(surfacetilesnumber.Text) * g / 92903.04, "######.##")
 				ris = (d + p) * 2
 				If Int(ris / da * rid) = ris / da * rid Then
 					bordertilesnumber.Text = Int(ris / da * rid)
 				Else
 					bordertilesnumber.Text = Int(ris / da * rid) + 1
 				End If
-				bordertilesnumbermq.Text = VB6.Format(CDbl(bordertilesnumber.Text) * g / 9290300, "######.##")
+				bordertilesnumbermq.Text = VB6.Format(CDbl(bordertilesnumber.Text) * g / 92903.04, "######.##")
 				If da <> dp Then '<> rettangolare
 					
-					If Int(ris / dp) = ris / dp Then
-						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp)
-						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format(Int(ris / dp) * g / 9290300, "######.##")
+					If Int(ris / dp * rid) = ris / dp * rid Then
+						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp * rid)
+						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format(Int(ris / dp * rid) * g / 92903.04, "######.##")
 					Else
-						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp) + 1
-						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format((Int(ris / dp) + 1) * g / 9290300, "######.##")
+						bordertilesnumber.Text = bordertilesnumber.Text & "/" & Int(ris / dp * rid) + 1
+						bordertilesnumbermq.Text = bordertilesnumbermq.Text & "/" & VB6.Format((Int(ris / dp * rid) + 1) * g / 92903.04, "######.##")
 					End If
 				Else 'rettangolare
 				End If
@@ -173,9 +172,9 @@ Friend Class tilescalculator
 				End If
 			Next 
 			If Flag = 0 Then
-				' Values outside the range above 0 and up to 1000, as read by Val, also reset the
-				' field.
-				If Val(larghezzaarea.Text) <= 0 Or Val(larghezzaarea.Text) > 1000 Then
+				' Values outside the range above 0 and up to 1000, read with "," or "." as the
+				' decimal separator, also reset the field.
+				If Val(Replace(larghezzaarea.Text, ",", ".")) <= 0 Or Val(Replace(larghezzaarea.Text, ",", ".")) > 1000 Then
 					If sistema = 0 Then
 						larghezzaarea.Text = "0,00"
 					Else
@@ -219,7 +218,7 @@ Friend Class tilescalculator
 				End If
 			Next 
 			If Flag = 0 Then
-				If Val(lunghezzaarea.Text) <= 0 Or Val(lunghezzaarea.Text) > 1000 Then
+				If Val(Replace(lunghezzaarea.Text, ",", ".")) <= 0 Or Val(Replace(lunghezzaarea.Text, ",", ".")) > 1000 Then
 					If sistema = 0 Then
 						lunghezzaarea.Text = "0,00"
 					Else
