@@ -18,7 +18,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
         Public Sub Print(ByVal printForm As System.Windows.Forms.Form, ByVal printFormOption As Integer)
             Dim immagine As New Bitmap(printForm.Width, printForm.Height)
-            printForm.DrawToBitmap(immagine, New Rectangle(Point.Empty, immagine.Size))
+            Disegna(printForm, immagine, Point.Empty)
             If PrintAction = System.Drawing.Printing.PrintAction.PrintToPreview Then
                 Using anteprima As New System.Windows.Forms.Form
                     anteprima.Text = printForm.Text
@@ -27,6 +27,17 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                     anteprima.ShowDialog(printForm)
                 End Using
             End If
+        End Sub
+
+        ' Mono's DrawToBitmap paints a control without its children, so each child is drawn after it.
+        Private Shared Sub Disegna(ByVal controllo As Control, ByVal immagine As Bitmap, ByVal posizione As Point)
+            Using parte As New Bitmap(controllo.Width, controllo.Height), disegno = Graphics.FromImage(immagine)
+                controllo.DrawToBitmap(parte, New Rectangle(Point.Empty, parte.Size))
+                disegno.DrawImage(parte, posizione)
+            End Using
+            For Each figlio In controllo.Controls.Cast(Of Control).Reverse().Where(Function(c) c.Visible)
+                Disegna(figlio, immagine, posizione + New Size(figlio.Location))
+            Next
         End Sub
     End Class
 
