@@ -100,7 +100,6 @@ Public Class Lavori
                    Sub(messaggio)
                        Dim testiMostrati = messaggio.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Select(Function(campo) TryCast(campo.GetValue(messaggio), String))
                        Assert.Contains(testi(20), testiMostrati)
-                       messaggio.Close()
                    End Sub)
         Assert.Equal({"0,00", "0,00"}, Ui(Function() {Finestra.lunghezzaarea.Text, Finestra.larghezzaarea.Text}))
     End Sub
@@ -165,8 +164,10 @@ Public Class Lavori
     Public Sub Job09_PrintShowsAPreviewOfTheWindow()
         ConDialogo(Sub() Finestra.menu06.PerformClick(),
                    Sub(anteprima)
-                       Assert.Equal(Finestra.Size, anteprima.Controls.OfType(Of PictureBox).Single().Image.Size)
-                       anteprima.Close()
+                       Dim immagine As Bitmap = anteprima.Controls.OfType(Of PictureBox).Single().Image
+                       Dim risultato = Finestra.surfacetilesnumber
+                       Assert.Equal(Finestra.Size, immagine.Size)
+                       Assert.Equal(risultato.BackColor.ToArgb(), immagine.GetPixel(risultato.Left + 5, risultato.Top + risultato.Height \ 2).ToArgb())
                    End Sub)
     End Sub
 
@@ -186,10 +187,9 @@ Public Class Lavori
         Try
             ConDialogo(Sub() Finestra.menu011.PerformClick(),
                        Sub(dialogo)
+                           ' Its OK button ends the program, and with it this test run: the dialog is closed.
                            Dim finestraUscita As Tilescalculator.uscita = dialogo
                            Assert.Equal("Thank you for having used software freeware", finestraUscita.Label1.Text)
-                           ' Its OK button ends the program, and with it this test run.
-                           finestraUscita.Close()
                        End Sub)
         Finally
             Ui(Sub() Finestra.menu080.PerformClick())

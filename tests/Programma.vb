@@ -53,7 +53,7 @@ Friend Module Programma
 
     ''' <summary>
     ''' Runs azione, which opens a modal dialog, on the window's thread; hands that dialog to
-    ''' rispondi there, which closes it, and waits for azione to end.
+    ''' rispondi there, closes it if it is still open, and waits for azione to end.
     ''' </summary>
     Friend Sub ConDialogo(ByVal azione As Action, ByVal rispondi As Action(Of Form))
         Dim esito = Finestra.BeginInvoke(azione)
@@ -64,8 +64,12 @@ Friend Module Programma
             If dialogo IsNot Nothing Then Exit For
         Next
         Assert.NotNull(dialogo)
-        Ui(Sub() rispondi(dialogo))
-        Finestra.EndInvoke(esito)
+        Try
+            Ui(Sub() rispondi(dialogo))
+        Finally
+            Ui(Sub() Dialoghi().ForEach(Sub(aperto) aperto.Close()))
+            Finestra.EndInvoke(esito)
+        End Try
     End Sub
 
     ''' <summary>
