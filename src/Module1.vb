@@ -41,6 +41,11 @@ Module Module1
     ''' </summary>
     Public Declare Function GetDC Lib "user32" (ByVal hwnd As Integer) As Integer
     Public Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Integer, ByVal hdc As Integer) As Integer
+    '---------------- Legge un numero con "," o "." come separatore decimale, in ogni lingua
+    Function LeggiNumero(ByVal testo As String) As Double
+        LeggiNumero = Val(Replace(testo, ",", "."))
+    End Function
+
     '---------------- Cambia sistema di misura attraverso flag
     Sub cambiasistema(ByRef sistema As Short)
         If sistema = 0 Then

@@ -14,7 +14,7 @@ Friend Class tilescalculator
 		label1.text = testi(10)
 		' A zero length or width stops the calculation. Both fields go back to the default text
 		' for the current unit system.
-		If Val(Replace(lunghezzaarea.Text, ",", ".")) = 0 Or Val(Replace(larghezzaarea.Text, ",", ".")) = 0 Then
+		If LeggiNumero(lunghezzaarea.Text) = 0 Or LeggiNumero(larghezzaarea.Text) = 0 Then
 			Beep()
 			Y = MsgBox(testi(20), MsgBoxStyle.Critical, "Tiles Calculator")
 			If sistema = 0 Then
@@ -42,13 +42,13 @@ Friend Class tilescalculator
 			If sistema = 0 Then
 				' Surface sizes are in metres here. Multiplying by 1000 keeps all the lengths in
 				' mm.
-				d = Val(Replace(lunghezzaarea.Text, ",", ".")) * 1000
-				p = Val(Replace(larghezzaarea.Text, ",", ".")) * 1000
+				d = LeggiNumero(lunghezzaarea.Text) * 1000
+				p = LeggiNumero(larghezzaarea.Text) * 1000
 				a = d * p
 				' Tile sizes are in cm and the joint in mm, so the tile is scaled ×10 before the
 				' joint is added. da and dp are each tile side plus one joint, in mm.
-				da = Val(Replace(lunghezzatiles.Text, ",", ".")) * 10 + Val(Replace(spessorefuga.Text, ",", "."))
-				dp = Val(Replace(larghezzatiles.Text, ",", ".")) * 10 + Val(Replace(spessorefuga.Text, ",", "."))
+				da = LeggiNumero(lunghezzatiles.Text) * 10 + LeggiNumero(spessorefuga.Text)
+				dp = LeggiNumero(larghezzatiles.Text) * 10 + LeggiNumero(spessorefuga.Text)
 				g = da * dp
 				' Rounds up to the next whole tile, and only exact quotients stay as they are. For
 				' example, 3 m × 2 m with 30×30 cm tiles and a 2 mm joint gives a = 6,000,000 mm²
@@ -105,8 +105,8 @@ Friend Class tilescalculator
 				a = d * p
 				' In imperial mode the tile sizes and the joint are all taken as inches and
 				' converted to mm, so g is in mm² as in the metric branch.
-				da = Val(Replace(lunghezzatiles.Text, ",", ".")) * 25.4 + Val(Replace(spessorefuga.Text, ",", ".")) * 25.4
-				dp = Val(Replace(larghezzatiles.Text, ",", ".")) * 25.4 + Val(Replace(spessorefuga.Text, ",", ".")) * 25.4
+				da = LeggiNumero(lunghezzatiles.Text) * 25.4 + LeggiNumero(spessorefuga.Text) * 25.4
+				dp = LeggiNumero(larghezzatiles.Text) * 25.4 + LeggiNumero(spessorefuga.Text) * 25.4
 				g = da * dp
 				If Int(a / g * rid) = a / g * rid Then
 					surfacetilesnumber.Text = Int(a / g * rid)
@@ -174,7 +174,7 @@ Friend Class tilescalculator
 			If Flag = 0 Then
 				' Values outside the range above 0 and up to 1000, read with "," or "." as the
 				' decimal separator, also reset the field.
-				If Val(Replace(larghezzaarea.Text, ",", ".")) <= 0 Or Val(Replace(larghezzaarea.Text, ",", ".")) > 1000 Then
+				If LeggiNumero(larghezzaarea.Text) <= 0 Or LeggiNumero(larghezzaarea.Text) > 1000 Then
 					If sistema = 0 Then
 						larghezzaarea.Text = "0,00"
 					Else
@@ -218,7 +218,7 @@ Friend Class tilescalculator
 				End If
 			Next 
 			If Flag = 0 Then
-				If Val(Replace(lunghezzaarea.Text, ",", ".")) <= 0 Or Val(Replace(lunghezzaarea.Text, ",", ".")) > 1000 Then
+				If LeggiNumero(lunghezzaarea.Text) <= 0 Or LeggiNumero(lunghezzaarea.Text) > 1000 Then
 					If sistema = 0 Then
 						lunghezzaarea.Text = "0,00"
 					Else
