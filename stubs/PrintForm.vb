@@ -17,9 +17,9 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print(ByVal printForm As System.Windows.Forms.Form, ByVal printFormOption As Integer)
-            Dim immagine As New Bitmap(printForm.Width, printForm.Height)
-            Disegna(printForm, immagine, Point.Empty)
             If PrintAction = System.Drawing.Printing.PrintAction.PrintToPreview Then
+                Dim immagine As New Bitmap(printForm.Width, printForm.Height)
+                Disegna(printForm, immagine, Point.Empty)
                 Using anteprima As New System.Windows.Forms.Form
                     anteprima.Text = printForm.Text
                     anteprima.ClientSize = immagine.Size
