@@ -8,14 +8,17 @@ Friend Module Programma
     Friend Function Finestra() As Tilescalculator.tilescalculator
         If finestraAvviata Is Nothing Then
             Dim pronta As New ManualResetEvent(False)
+            Dim aperta As EventHandler = Nothing
+            aperta = Sub()
+                         RemoveHandler Application.Idle, aperta
+                         finestraAvviata = Application.OpenForms.OfType(Of Tilescalculator.tilescalculator).First()
+                         pronta.Set()
+                     End Sub
             Dim avvio As New Thread(
                 Sub()
                     ' Figures are formatted with the culture's separator: the tests read them in en-US.
                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-                    AddHandler Application.Idle, Sub()
-                                                     finestraAvviata = Application.OpenForms.OfType(Of Tilescalculator.tilescalculator).First()
-                                                     pronta.Set()
-                                                 End Sub
+                    AddHandler Application.Idle, aperta
                     Tilescalculator.My.MyApplication.Main(New String() {})
                 End Sub)
             avvio.SetApartmentState(ApartmentState.STA)
