@@ -89,18 +89,18 @@ Friend Class tilescalculator
 				' Imperial entry is read as feet.inches, not as a decimal: the part before "." is
 				' whole feet (×304.8 mm) and the part after is whole inches (×25.4 mm). For
 				' example, "10.6" gives 10×304.8 + 6×25.4 = 3200.4 mm. Int drops any fraction of
-				' either part.
+				' either part, and an empty part counts as 0.
 				If InStr(lunghezzaarea.Text, ".") Then
-					d = Int(CDbl(Mid(lunghezzaarea.Text, 1, InStr(lunghezzaarea.Text, ".") - 1))) * 304.8
-					d = d + Int(CDbl(Mid(lunghezzaarea.Text, InStr(lunghezzaarea.Text, ".") + 1, (Len(lunghezzaarea.Text) - InStr(lunghezzaarea.Text, "."))))) * 25.4
+					d = Int(LeggiNumero(Mid(lunghezzaarea.Text, 1, InStr(lunghezzaarea.Text, ".") - 1))) * 304.8
+					d = d + Int(LeggiNumero(Mid(lunghezzaarea.Text, InStr(lunghezzaarea.Text, ".") + 1, (Len(lunghezzaarea.Text) - InStr(lunghezzaarea.Text, "."))))) * 25.4
 				Else
-					d = Int(CDbl(lunghezzaarea.Text)) * 304.8
+					d = Int(LeggiNumero(lunghezzaarea.Text)) * 304.8
 				End If
 				If InStr(larghezzaarea.Text, ".") Then
-					p = Int(CDbl(Mid(larghezzaarea.Text, 1, InStr(larghezzaarea.Text, ".") - 1))) * 304.8
-					p = p + Int(CDbl(Mid(larghezzaarea.Text, InStr(larghezzaarea.Text, ".") + 1, (Len(larghezzaarea.Text) - InStr(larghezzaarea.Text, "."))))) * 25.4
+					p = Int(LeggiNumero(Mid(larghezzaarea.Text, 1, InStr(larghezzaarea.Text, ".") - 1))) * 304.8
+					p = p + Int(LeggiNumero(Mid(larghezzaarea.Text, InStr(larghezzaarea.Text, ".") + 1, (Len(larghezzaarea.Text) - InStr(larghezzaarea.Text, "."))))) * 25.4
 				Else
-					p = Int(CDbl(larghezzaarea.Text)) * 304.8
+					p = Int(LeggiNumero(larghezzaarea.Text)) * 304.8
 				End If
 				a = d * p
 				' In imperial mode the tile sizes and the joint are all taken as inches and

@@ -82,6 +82,8 @@ Public Class Lavori
            End Sub)
         Try
             Assert.Equal({"84", "84.56", "37", "37.25"}, Calcola("10.6", "8", "12", "12", "0.04", 0))
+            ' A part left empty on either side of the point counts as 0 feet or 0 inches.
+            Assert.Equal({"4", "4.03", "17", "17.11"}, Calcola("8.", ".6", "12", "12", "0.04", 0))
         Finally
             Ui(Sub()
                    Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
