@@ -113,6 +113,8 @@ Public Class Lavori
         Ui(Sub()
                f.lunghezzaarea.Text = "3a"
                Assert.Equal("0,00", f.lunghezzaarea.Text)
+               f.lunghezzaarea.Text = "0,5"
+               Assert.Equal("0,5", f.lunghezzaarea.Text)
                f.larghezzaarea.Text = "1000,5"
                Assert.Equal("0,00", f.larghezzaarea.Text)
            End Sub)
