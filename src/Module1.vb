@@ -194,22 +194,22 @@ Module Module1
     '------------------------- Lancia Url o file exe -----------------------------------
     Function LanciaUrl(ByRef Indirizzo As String, ByRef Finestra As System.Windows.Forms.Form) As Integer
         Dim finestrah As Integer
-        Dim sWindowTitle As String
-        Dim sParent As String
+        Dim sOperation As String
+        Dim sParameters As String
         Dim sDefaultDir As String
         Dim lResult As Integer
 
         ' The form's handle becomes the owner window for any message the shell shows while opening
         ' the file or address.
         finestrah = Finestra.Handle.ToInt32()
-        sWindowTitle = vbNullString
-        sParent = vbNullString
+        sOperation = vbNullString
+        sParameters = vbNullString
         ' Working directory given to the launched program, whatever the address is.
         sDefaultDir = "c:\"
         ' A null operation makes ShellExecute use the file's default verb, and 3 asks for a
         ' maximized window. A result above 32 means the launch started; 32 or less is an error
         ' code.
-        lResult = ShellExecute(finestrah, sWindowTitle, Indirizzo, sParent, sDefaultDir, 3)
+        lResult = ShellExecute(finestrah, sOperation, Indirizzo, sParameters, sDefaultDir, 3)
         LanciaUrl = lResult
     End Function
 
