@@ -280,7 +280,7 @@ Friend Class tilescalculator
 
     Private Sub menu03_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu03.Click
 
-        Dim appopy, A As Object
+        Dim visualizzatore, A As Object
         Dim Y As Object
         A = ""
         ' Each line ends with a tab and a CR only. The layout is the same as the text written by
@@ -302,11 +302,11 @@ Friend Class tilescalculator
         A += Label20.Text + Space(5) + bordertilesnumbermq.Text + Label22.Text + vbTab + Chr(13)
         My.Computer.Clipboard.Clear()
         My.Computer.Clipboard.SetText(A)
-        'Lancia clibrd.exe viewer
+        'Lancia clipbrd.exe viewer
         On Error GoTo errore
-        appopy = "clipbrd.exe"
-        Y = Shell(appopy, 1)
-        Do While GetModuleFileName(Y, appopy, 1000) > 0
+        visualizzatore = "clipbrd.exe"
+        Y = Shell(visualizzatore, AppWinStyle.NormalFocus)
+        Do While GetModuleFileName(Y, visualizzatore, 1000) > 0
             System.Windows.Forms.Application.DoEvents()
         Loop
 
