@@ -8,7 +8,6 @@ Friend Class tilescalculator
 		Dim p, g As Double
 		Dim a, da, dp, d As Double
 		Dim rid, ris As Double
-		Dim Y As Object
 		' Label1 is reset before the suffix is added, so repeated clicks do not stack "(+5%)" onto
 		' the text.
 		label1.text = testi(10)
@@ -16,7 +15,7 @@ Friend Class tilescalculator
 		' for the current unit system.
 		If LeggiNumero(lunghezzaarea.Text) = 0 Or LeggiNumero(larghezzaarea.Text) = 0 Then
 			Beep()
-			Y = MsgBox(testi(20), MsgBoxStyle.Critical, "Tiles Calculator")
+			MsgBox(testi(20), MsgBoxStyle.Critical, "Tiles Calculator")
 			If sistema = 0 Then
 				lunghezzaarea.Text = "0,00"
 				larghezzaarea.Text = "0,00"
@@ -375,8 +374,7 @@ Err:
 
         Exit Sub
 Err:
-        Dim Y
-        Y = MsgBox("Error in print...", MsgBoxStyle.Critical, "Tiles Calculator")
+        MsgBox("Error in print...", MsgBoxStyle.Critical, "Tiles Calculator")
         Resume Next
 1100:
     End Sub
