@@ -281,7 +281,6 @@ Friend Class tilescalculator
 
         Dim visualizzatore, A As Object
         Dim Y As Object
-        A = ""
         ' Each line ends with a tab and a CR only. The layout is the same as the text written by
         ' menu04_Click_1, so keep the two in step.
         A = "TILE Calculator" & vbTab & Chr(13)
@@ -336,7 +335,6 @@ errore:
             On Error GoTo 0
             FileOpen(1, nomefile, OpenMode.Output, , , 230)
 
-            a = ""
             a = "TILE Calculator" & vbTab & Chr(13)
             a = a + vbTab + Chr(13)
             a += Label2.Text + Space(5) + lunghezzaarea.Text + Label5.Text + vbTab + Chr(13)
