@@ -380,9 +380,9 @@ Module Module1
         tilescalculator.Label10.Text = testi(8)
         ' testi(9) appears only in these tooltips. The three buttons share one text and differ
         ' only by the untranslated percentage suffix.
-        tilescalculator.ToolTip1.SetToolTip(tilescalculator.calcolo.Item(CShort(0)), testi(9) & " +0%")
-        tilescalculator.ToolTip1.SetToolTip(tilescalculator.calcolo.Item(CShort(1)), testi(9) & " +5%")
-        tilescalculator.ToolTip1.SetToolTip(tilescalculator.calcolo.Item(CShort(2)), testi(9) & " +10%")
+        tilescalculator.ToolTip1.SetToolTip(tilescalculator.calcolo.Item(0), testi(9) & " +0%")
+        tilescalculator.ToolTip1.SetToolTip(tilescalculator.calcolo.Item(1), testi(9) & " +5%")
+        tilescalculator.ToolTip1.SetToolTip(tilescalculator.calcolo.Item(2), testi(9) & " +10%")
         tilescalculator.Label1.Text = testi(10)
         ' Two labels show each result caption, so both pairs must stay in step.
         tilescalculator.Label16.Text = testi(11)
