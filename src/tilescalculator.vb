@@ -139,9 +139,9 @@ Friend Class tilescalculator
 		' The form starts in language 0 with the metric system, matching menu080 and menu0100,
 		' which the designer marks as checked.
 		lingua = 0
-		cambialingua((lingua))
+		cambialingua(lingua)
 		sistema = 0
-		cambiasistema((sistema))
+		cambiasistema(sistema)
 	End Sub
 	
 	Private Sub Label24_Click()
@@ -264,7 +264,7 @@ Friend Class tilescalculator
 
     Private Sub menu0100_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu0100.Click
         sistema = 0
-        cambiasistema((sistema))
+        cambiasistema(sistema)
         menu0100.Checked = True
         menu0101.Checked = False
     End Sub
@@ -272,7 +272,7 @@ Friend Class tilescalculator
     Private Sub menu0101_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu0101.Click
         ' Any value other than 0 selects imperial, because the code only ever tests sistema = 0.
         sistema = 2
-        cambiasistema((sistema))
+        cambiasistema(sistema)
         menu0100.Checked = False
         menu0101.Checked = True
     End Sub
@@ -388,7 +388,7 @@ Err:
 
     Private Sub menu080_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu080.Click
         lingua = 0
-        cambialingua((lingua))
+        cambialingua(lingua)
         ' Exactly one language item is checked at any time. Each language handler clears the other
         ' five.
         menu080.Checked = True
@@ -402,7 +402,7 @@ Err:
 
     Private Sub menu081_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu081.Click
         lingua = 1
-        cambialingua((lingua))
+        cambialingua(lingua)
         menu080.Checked = False
         menu081.Checked = True
         menu082.Checked = False
@@ -413,7 +413,7 @@ Err:
 
     Private Sub menu082_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu082.Click
         lingua = 2
-        cambialingua((lingua))
+        cambialingua(lingua)
         menu080.Checked = False
         menu081.Checked = False
         menu082.Checked = True
@@ -424,7 +424,7 @@ Err:
 
     Private Sub menu083_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu083.Click
         lingua = 3
-        cambialingua((lingua))
+        cambialingua(lingua)
         menu080.Checked = False
         menu081.Checked = False
         menu082.Checked = False
@@ -435,7 +435,7 @@ Err:
 
     Private Sub menu084_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu084.Click
         lingua = 4
-        cambialingua((lingua))
+        cambialingua(lingua)
         menu080.Checked = False
         menu081.Checked = False
         menu082.Checked = False
@@ -446,7 +446,7 @@ Err:
 
     Private Sub menu085_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu085.Click
         lingua = 5
-        cambialingua((lingua))
+        cambialingua(lingua)
         menu080.Checked = False
         menu081.Checked = False
         menu082.Checked = False
