@@ -262,14 +262,14 @@ Friend Class tilescalculator
 		End If
 	End Sub
 
-    Private Sub menu0100_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu0100.Click
+    Private Sub menu0100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu0100.Click
         sistema = 0
         cambiasistema(sistema)
         menu0100.Checked = True
         menu0101.Checked = False
     End Sub
 
-    Private Sub menu0101_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu0101.Click
+    Private Sub menu0101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu0101.Click
         ' Any value other than 0 selects imperial, because the code only ever tests sistema = 0.
         sistema = 2
         cambiasistema(sistema)
@@ -277,12 +277,12 @@ Friend Class tilescalculator
         menu0101.Checked = True
     End Sub
 
-    Private Sub menu03_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu03.Click
+    Private Sub menu03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu03.Click
 
         Dim visualizzatore, A As Object
         Dim Y As Object
         ' Each line ends with a tab and a CR only. The layout is the same as the text written by
-        ' menu04_Click_1, so keep the two in step.
+        ' menu04_Click, so keep the two in step.
         A = "TILE Calculator" & vbTab & Chr(13)
         A = A + vbTab + Chr(13)
 
@@ -316,7 +316,7 @@ errore:
 
     End Sub
 
-    Private Sub menu04_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu04.Click
+    Private Sub menu04_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu04.Click
         Dim a As Object
         On Error GoTo Err
 
@@ -364,7 +364,7 @@ Err:
         FileClose(1)
     End Sub
 
-    Private Sub menu06_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu06.Click
+    Private Sub menu06_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu06.Click
         On Error GoTo Err
 
         ' PrintForm1 is set to PrintToPreview. Any error shows a message and returns.
@@ -377,16 +377,16 @@ Err:
 1100:
     End Sub
 
-    Private Sub menu09_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu09.Click
+    Private Sub menu09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu09.Click
         Info.ShowDialog()
     End Sub
 
 
-    Private Sub menu011_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu011.Click
+    Private Sub menu011_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu011.Click
         uscita.ShowDialog()
     End Sub
 
-    Private Sub menu080_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu080.Click
+    Private Sub menu080_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu080.Click
         lingua = 0
         cambialingua(lingua)
         ' Exactly one language item is checked at any time. Each language handler clears the other
