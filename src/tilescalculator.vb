@@ -10,7 +10,7 @@ Friend Class tilescalculator
 		Dim rid, ris As Double
 		' Label1 is reset before the suffix is added, so repeated clicks do not stack "(+5%)" onto
 		' the text.
-		label1.text = testi(10)
+		Label1.Text = testi(10)
 		' A zero length or width stops the calculation. Both fields go back to the default text
 		' for the current unit system.
 		If LeggiNumero(lunghezzaarea.Text) = 0 Or LeggiNumero(larghezzaarea.Text) = 0 Then
@@ -29,13 +29,13 @@ Friend Class tilescalculator
 			Select Case Index
 				Case 0
 					rid = 1
-					label1.text = label1.text & " (+0%)"
+					Label1.Text = Label1.Text & " (+0%)"
 				Case 1
 					rid = 1.05
-					label1.text = label1.text & " (+5%)"
+					Label1.Text = Label1.Text & " (+5%)"
 				Case 2
 					rid = 1.1
-					label1.text = label1.text & " (+10%)"
+					Label1.Text = Label1.Text & " (+10%)"
 			End Select
 			
 			If sistema = 0 Then
